@@ -6,6 +6,7 @@ Imports System.Activities.Validation
 Imports System.Activities.XamlIntegration
 Imports Microsoft.VisualBasic.Activities
 Imports System.Net
+Imports Security = System.Security
 
 Namespace Namespace_56b6
 

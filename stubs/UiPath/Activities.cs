@@ -182,7 +182,8 @@ namespace UiPath.UIAutomationNext.Activities
     }
 
     /// <summary>Reads the target table into a new DataTable, clicking NextLink while the page has
-    /// it, up to MaximumResults rows when that is above 0, and writes the table through DataTable.</summary>
+    /// it, up to MaximumResults rows when that is above 0, and writes the table through DataTable.
+    /// The table replaces what DataTable held, as the workflow asks with AppendResults false.</summary>
     public sealed class NExtractData : NChildActivity
     {
         public bool AppendResults { get; set; }

@@ -6,6 +6,10 @@ Public Class MainExpressionsTests
         New Variable(Of SecureString) With {.Name = "password"},
         New Variable(Of DataTable) With {.Name = "dt_ExtractWI"}}
 
+    ' The same layout with an outer variable ahead of the four, as the workflow's scopes may have.
+    Private Shared ReadOnly WithOuterVariable As LocationReference() =
+        New LocationReference() {New Variable(Of Integer) With {.Name = "outer"}}.Concat(Layout).ToArray()
+
     ' The six expressions as the workflow asks for them, in the order of their ids.
     Private Shared ReadOnly Expressions As (Text As String, Type As Type, IsReference As Boolean)() = {
         ("new System.Net.NetworkCredential("""", ""<password>"").SecurePassword", GetType(SecureString), False),
@@ -31,10 +35,9 @@ Public Class MainExpressionsTests
 
     <Fact>
     Public Sub CanExecuteExpression_MapsTheSixExpressionsToIds0To5()
-        Dim withOuterVariable = New LocationReference() {New Variable(Of Integer) With {.Name = "outer"}}.Concat(Layout).ToArray()
         For id = 0 To 5
             Assert.Equal((True, id), Match(Expressions(id), Layout))
-            Assert.Equal((True, id), Match(Expressions(id), withOuterVariable))
+            Assert.Equal((True, id), Match(Expressions(id), WithOuterVariable))
         Next
         Assert.Equal("VB", root.GetLanguage())
         Assert.Empty(root.GetRequiredLocations(0))
@@ -61,7 +64,7 @@ Public Class MainExpressionsTests
     <Fact>
     Public Sub InvokeExpression_ReturnsEachValue()
         Dim password = New NetworkCredential("", "secret").SecurePassword
-        ' An outer variable ahead of the four, as the workflow's scopes may have.
+        ' A location for each reference of WithOuterVariable.
         Dim locations As Location() = {
             New Location(Of Integer) With {.Value = 7},
             New Location(Of Object),
@@ -69,9 +72,8 @@ Public Class MainExpressionsTests
             New Location(Of SecureString) With {.Value = password},
             New Location(Of DataTable) With {.Value = New DataTable()}}
         ' The runtime asks for each expression before it invokes it.
-        Dim references = New LocationReference() {New Variable(Of Integer) With {.Name = "outer"}}.Concat(Layout).ToArray()
         For Each expression In Expressions
-            Match(expression, references)
+            Match(expression, WithOuterVariable)
         Next
 
         Assert.Equal("<password>", New NetworkCredential("", CType(root.InvokeExpression(0, locations), SecureString)).Password)
@@ -89,7 +91,7 @@ Public Class MainExpressionsTests
         Assert.Equal(Of Object)(2, root.InvokeExpression(5, locations))
 
         Assert.Null(root.InvokeExpression(6, locations))
-        Assert.Null(root.InvokeExpression(6, references, Nothing))
+        Assert.Null(root.InvokeExpression(6, WithOuterVariable, Nothing))
     End Sub
 
     <Fact>

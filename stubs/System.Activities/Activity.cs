@@ -1,9 +1,7 @@
 // Plain stand-in for the workflow runtime's activities (System.Activities, an engine that no
 // registry serves here). It runs a tree synchronously on the calling thread and holds only the
 // members that the workflow, its compiled expression root and the activity stand-ins use.
-using System.Activities.Expressions;
 using System.Activities.XamlIntegration;
-using System.Collections.Generic;
 
 namespace System.Activities
 {
@@ -14,9 +12,7 @@ namespace System.Activities
 
         protected Func<Activity> Implementation { get; set; }
 
-        // Set through TextExpression and CompiledExpressionInvoker; nothing compiles with the first two.
-        internal IList<string> Namespaces;
-        internal IList<AssemblyReference> References;
+        // Set through CompiledExpressionInvoker.
         internal ICompiledExpressionRoot CompiledExpressionRoot;
 
         internal virtual void Run(ActivityContext context)

@@ -20,13 +20,16 @@ namespace System.Activities.Expressions
         public AssemblyName AssemblyName { get; set; }
     }
 
+    /// <summary>Nothing compiles here, so the namespaces and references for compiling are not kept.</summary>
     public static class TextExpression
     {
-        public static void SetNamespacesForImplementation(Activity target, IList<string> namespaces) =>
-            target.Namespaces = namespaces;
+        public static void SetNamespacesForImplementation(Activity target, IList<string> namespaces)
+        {
+        }
 
-        public static void SetReferencesForImplementation(Activity target, IList<AssemblyReference> references) =>
-            target.References = references;
+        public static void SetReferencesForImplementation(Activity target, IList<AssemblyReference> references)
+        {
+        }
     }
 
     public static class CompiledExpressionInvoker

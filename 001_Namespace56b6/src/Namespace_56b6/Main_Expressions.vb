@@ -897,8 +897,8 @@ Public Class Main_Expressions
         ''' </summary>
         <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
         Friend Function __Expr0GetTree() As Expression
-            Dim exprTree As Expression(Of System.Func(Of Security.SecureString)) = Expression.Lambda(Of System.Func(Of Security.SecureString))(Expression.[Property](Expression.[New](GetType(NETWORKCREDENTIAL).GetConstructor((System.Reflection.BindingFlags.Public  _
-                                    Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)), Nothing, New Type() {GetType(String), GetType(String)}, Nothing), New Expression() {Expression.Constant("", GetType(String)), Expression.Constant("<password>", GetType(String))}), GetType(NETWORKCREDENTIAL).GetMethod("get_SecurePassword", (System.Reflection.BindingFlags.Public  _
+            Dim exprTree As Expression(Of System.Func(Of Security.SecureString)) = Expression.Lambda(Of System.Func(Of Security.SecureString))(Expression.[Property](Expression.[New](GetType(NetworkCredential).GetConstructor((System.Reflection.BindingFlags.Public  _
+                                    Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)), Nothing, New Type() {GetType(String), GetType(String)}, Nothing), New Expression() {Expression.Constant("", GetType(String)), Expression.Constant("<password>", GetType(String))}), GetType(NetworkCredential).GetMethod("get_SecurePassword", (System.Reflection.BindingFlags.Public  _
                                 Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)), Nothing, New Type(-1) {}, Nothing)))
             Return MyBase.RewriteExpressionTree(exprTree)
         End Function
@@ -982,7 +982,7 @@ Public Class Main_Expressions
             ' RowCount is a static method looked up by name with a single DataTable parameter. The
             ' call is converted to Object so the lambda matches Func(Of Object), in line with the
             ' type accepted in CanExecuteExpression.
-            Dim exprTree As Expression(Of System.Func(Of Object)) = Expression.Lambda(Of System.Func(Of Object))(Expression.Convert(Expression.[Call](Nothing, GetType(UiPath.Core.Activities.DATATABLEEXTENSIONS).GetMethod("RowCount", (System.Reflection.BindingFlags.Public  _
+            Dim exprTree As Expression(Of System.Func(Of Object)) = Expression.Lambda(Of System.Func(Of Object))(Expression.Convert(Expression.[Call](Nothing, GetType(UiPath.Core.Activities.DataTableExtensions).GetMethod("RowCount", (System.Reflection.BindingFlags.Public  _
                                 Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Static)), Nothing, New Type() {GetType(Data.DataTable)}, Nothing), New Expression() {Expression.[Property](Expression.Constant(Me, GetType(Main_Expressions_TypedDataContext3_ForReadOnly)), GetType(Main_Expressions_TypedDataContext3_ForReadOnly).GetMethod("get_dt_ExtractWI", (System.Reflection.BindingFlags.NonPublic  _
                                         Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.InvokeMethod)), Nothing, New Type(-1) {}, Nothing))}), GetType(Object)))
             Return MyBase.RewriteExpressionTree(exprTree)
@@ -993,7 +993,7 @@ Public Class Main_Expressions
         Public Function __Expr5Get() As Object
             ' Reads dt_ExtractWI at the moment of evaluation, so the count reflects whatever table
             ' the earlier steps left in that variable.
-            Return UiPath.Core.Activities.DATATABLEEXTENSIONS.RowCount(Me.dt_ExtractWI)
+            Return UiPath.Core.Activities.DataTableExtensions.RowCount(Me.dt_ExtractWI)
         End Function
         
         <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _

@@ -509,8 +509,8 @@ namespace GalbeZo
             Variable3.Name = Name2;
             Variable3.Modifiers = System.Activities.VariableModifiers.None;
 
-            System.Activities.Statements.Sequence Implementation1 = new System.Activities.Statements.Sequence();
-            System.Collections.ObjectModel.Collection<System.Activities.Activity> Activities1 = Implementation1.Activities;
+            System.Activities.Statements.Sequence Handler1 = new System.Activities.Statements.Sequence();
+            System.Collections.ObjectModel.Collection<System.Activities.Activity> Activities1 = Handler1.Activities;
 
             UiPath.UIAutomationNext.Activities.NTypeInto TypeIntoUsername = new UiPath.UIAutomationNext.Activities.NTypeInto();
             // The window is brought to the front and the field is clicked once before typing.
@@ -692,26 +692,26 @@ namespace GalbeZo
             Activities1.Add((UiPath.Core.Activities.LogMessage)Init(LogMessage1, "LogMessage_1"));
             // Variables are attached to the inner sequence after its activities are built. They
             // are declared on that sequence, so every step in it can reach them.
-            Implementation1.Variables.Add(Variable1);
-            Implementation1.Variables.Add(Variable2);
-            Implementation1.Variables.Add(Variable3);
-            Implementation1.DisplayName = DisplayName25;
+            Handler1.Variables.Add(Variable1);
+            Handler1.Variables.Add(Variable2);
+            Handler1.Variables.Add(Variable3);
+            Handler1.DisplayName = DisplayName25;
             // The inner sequence becomes the body of the browser card, so every step runs only
             // while the card holds the browser.
-            Body1.Handler = (System.Activities.Statements.Sequence)Init(Implementation1, "Sequence_2");
+            Body1.Handler = (System.Activities.Statements.Sequence)Init(Handler1, "Sequence_2");
             Body1.DisplayName = DisplayName26;
 
-            UiPath.UIAutomationNext.TargetApp Body2 = new UiPath.UIAutomationNext.TargetApp();
+            UiPath.UIAutomationNext.TargetApp TargetApp1 = new UiPath.UIAutomationNext.TargetApp();
             // An all-zero area means the card does not restrict the window region.
-            Body2.Area = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("0, 0, 0, 0")));
-            Body2.BrowserType = UiPath.UIAutomationNext.Enums.NBrowserType.Chrome;
-            Body2.IconBase64 = "iVBORw0KGgoAAAANSUhEUgAAACAAAAAgCAYAAABzenr0AAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAReSURBVFhHvZdtbFNlFMcf3SxUfI0miLAEWdShCV+EGD9oUJBJAobwQb8IGklkKEQkcy8MZK90tGsnZbxsvkDmxsYkS8QFPhDYLIy+sbv2rhW3dYPFbGyVbYwJJMu2wzm3Prd317ZCc+uHf9vnPC/n13PPc57nMrZX6EPdQo39zyKf1wgAZJWQ2sJtzYVrkw+lDT9G5UbBZWB5TmC7XIlRHgnXJ4hSyecwAYwxAzawM/1EoKFSvLEh97eBjOw4xedmNg9k7LSFRO2sloEMg2Po0x3n+4tYMUaiUIr0SAiAiL5xwfrGqyvSt69hiZZuXzv6cwP+cQVAoRveqQtsizRBS33vHV6cTAD5agA0rG7o+SLSpHg0ODG9aGlFR+vy+kCl0l4p3HgpKkC6RgAA8GxSqQfY5zZgm22wq3XwFO+zOIeiA6z5OQyQctBXpTd6BdwZwrsNPVZuV2vJD3/YWOFl9xNmr5hULGwiW8v1OxvZpmZg5SKw7a2Y8e3Ax5c5g9EB1p4MA+hNnjssH7dlth2WHusMcrta8yt8wHLswIpwbEHbUW5P/e4KsK0XJDX2jBVw+30DPGkR7awIt8pOJ7xR03WO29VadNg/Ke1tLDJPfyvuUfbtbu5fn+MIvqK0HYmVAzMAzKJTAdCsXEQpBJimMQQwx+TNjzRm6PbUQ/x3lWc4cQC60nYZYOEhP+jxsTxqbAfMp3JurxZHNAY44p/iAHpFBB63eIF9jbmBJVhn9Bi5vdanPYAcASUA/mtgu7H24+H2nLVDttdoDZAaBWAB7Q4CwLo/d38cAE9Z7hsg4iOIC+B9BcDsfR6XdGrhFltW3XWe29VKq/JPSAAGHFsiyPs9LgBlJcQk8mGFA5ZlhxX1gTPcrlbKobCjOWavidvjAnjreEAG+Ph03yn21SVgmZfg9druAW5XK9mI2Y5HOct2gFUIbuH25w/EAfBmTRjgqH9ks1RK6VDBx9B5a+IF3sc1DbCE5TqoBEvb7drfE/N431xrx4MDrKwPA5D0Zeg8FxehwXvckHfh+icmVzCt7vfRxTkt/VmMzopinLv1IrxW03VTOTdaBKpjAbynOo6b/hzfwj46hxmO/ZQPGGZdGYac2plYZOgOSU4+s8HoFKxSzk2hHKBHg3VgntUnnxExI6AGIH3Y1NfGdmAufInHKk2ik48umBgRsusK3LDhbL9c6biYAZ1suyglMUbpILfX+R8QgNTUO77sg8beX58xeuAxrO3JeL7Pt4jjG3+5+lPf3UldpDlvH+++mXqgY/LlSj8srw1kcfsxMcZhFA1ASx0WYgDglSzhl9IfPcNpUQHwUro20iStNQsf47+v5ZjN6072lpy4Mrqw3BV81eSYKSPKjCq1D0ptc4Qx/6UK4a8XjY6hdcmUoJi86FsCCL2aIUQSdszGRHsYvylMWusRFNuLotoReh2UXs1CDXpXo9cl2l5ElwjxtblPEn50o0ZQQUmGf74ToZlro0+h8x4tMHhuvyezngAAAABJRU5ErkJggg==";
-            Body2.InformativeScreenshot = InformativeScreenshot7;
+            TargetApp1.Area = ((System.Drawing.Rectangle)(System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Drawing.Rectangle)).ConvertFrom("0, 0, 0, 0")));
+            TargetApp1.BrowserType = UiPath.UIAutomationNext.Enums.NBrowserType.Chrome;
+            TargetApp1.IconBase64 = "iVBORw0KGgoAAAANSUhEUgAAACAAAAAgCAYAAABzenr0AAAAAXNSR0IArs4c6QAAAARnQU1BAACxjwv8YQUAAAReSURBVFhHvZdtbFNlFMcf3SxUfI0miLAEWdShCV+EGD9oUJBJAobwQb8IGklkKEQkcy8MZK90tGsnZbxsvkDmxsYkS8QFPhDYLIy+sbv2rhW3dYPFbGyVbYwJJMu2wzm3Prd317ZCc+uHf9vnPC/n13PPc57nMrZX6EPdQo39zyKf1wgAZJWQ2sJtzYVrkw+lDT9G5UbBZWB5TmC7XIlRHgnXJ4hSyecwAYwxAzawM/1EoKFSvLEh97eBjOw4xedmNg9k7LSFRO2sloEMg2Po0x3n+4tYMUaiUIr0SAiAiL5xwfrGqyvSt69hiZZuXzv6cwP+cQVAoRveqQtsizRBS33vHV6cTAD5agA0rG7o+SLSpHg0ODG9aGlFR+vy+kCl0l4p3HgpKkC6RgAA8GxSqQfY5zZgm22wq3XwFO+zOIeiA6z5OQyQctBXpTd6BdwZwrsNPVZuV2vJD3/YWOFl9xNmr5hULGwiW8v1OxvZpmZg5SKw7a2Y8e3Ax5c5g9EB1p4MA+hNnjssH7dlth2WHusMcrta8yt8wHLswIpwbEHbUW5P/e4KsK0XJDX2jBVw+30DPGkR7awIt8pOJ7xR03WO29VadNg/Ke1tLDJPfyvuUfbtbu5fn+MIvqK0HYmVAzMAzKJTAdCsXEQpBJimMQQwx+TNjzRm6PbUQ/x3lWc4cQC60nYZYOEhP+jxsTxqbAfMp3JurxZHNAY44p/iAHpFBB63eIF9jbmBJVhn9Bi5vdanPYAcASUA/mtgu7H24+H2nLVDttdoDZAaBWAB7Q4CwLo/d38cAE9Z7hsg4iOIC+B9BcDsfR6XdGrhFltW3XWe29VKq/JPSAAGHFsiyPs9LgBlJcQk8mGFA5ZlhxX1gTPcrlbKobCjOWavidvjAnjreEAG+Ph03yn21SVgmZfg9druAW5XK9mI2Y5HOct2gFUIbuH25w/EAfBmTRjgqH9ks1RK6VDBx9B5a+IF3sc1DbCE5TqoBEvb7drfE/N431xrx4MDrKwPA5D0Zeg8FxehwXvckHfh+icmVzCt7vfRxTkt/VmMzopinLv1IrxW03VTOTdaBKpjAbynOo6b/hzfwj46hxmO/ZQPGGZdGYac2plYZOgOSU4+s8HoFKxSzk2hHKBHg3VgntUnnxExI6AGIH3Y1NfGdmAufInHKk2ik48umBgRsusK3LDhbL9c6biYAZ1suyglMUbpILfX+R8QgNTUO77sg8beX58xeuAxrO3JeL7Pt4jjG3+5+lPf3UldpDlvH+++mXqgY/LlSj8srw1kcfsxMcZhFA1ASx0WYgDglSzhl9IfPcNpUQHwUro20iStNQsf47+v5ZjN6072lpy4Mrqw3BV81eSYKSPKjCq1D0ptc4Qx/6UK4a8XjY6hdcmUoJi86FsCCL2aIUQSdszGRHsYvylMWusRFNuLotoReh2UXs1CDXpXo9cl2l5ElwjxtblPEn50o0ZQQUmGf74ToZlro0+h8x4tMHhuvyezngAAAABJRU5ErkJggg==";
+            TargetApp1.InformativeScreenshot = InformativeScreenshot7;
             // The window is matched by the sign-in page title. With exact title matching off, the
             // match is looser, which lets the card attach when the title differs slightly.
-            Body2.Selector = new System.Activities.InArgument<string>() {Expression = new System.Activities.Expressions.Literal<string>() {Value = Selector3, Result = null, DisplayName = "Literal<String>"}, EvaluationOrder = -1};
-            Body2.Url = new System.Activities.InArgument<string>() {Expression = new System.Activities.Expressions.Literal<string>() {Value = BrowserURL1, Result = null, DisplayName = "Literal<String>"}, EvaluationOrder = -1};
-            Body2.IsExactTitleEnabled = false;
+            TargetApp1.Selector = new System.Activities.InArgument<string>() {Expression = new System.Activities.Expressions.Literal<string>() {Value = Selector3, Result = null, DisplayName = "Literal<String>"}, EvaluationOrder = -1};
+            TargetApp1.Url = new System.Activities.InArgument<string>() {Expression = new System.Activities.Expressions.Literal<string>() {Value = BrowserURL1, Result = null, DisplayName = "Literal<String>"}, EvaluationOrder = -1};
+            TargetApp1.IsExactTitleEnabled = false;
 
             System.Activities.Statements.Sequence Implementation2 = new System.Activities.Statements.Sequence();
             UiPath.UIAutomationNext.Activities.NApplicationCard UseBrowserChrome = new UiPath.UIAutomationNext.Activities.NApplicationCard();
@@ -729,7 +729,7 @@ namespace GalbeZo
             // image fallback relies on.
             UseBrowserChrome.WindowResize = UiPath.UIAutomationNext.Enums.NWindowResize.Maximize;
             UseBrowserChrome.Body = Body1;
-            UseBrowserChrome.TargetApp = Body2;
+            UseBrowserChrome.TargetApp = TargetApp1;
             UseBrowserChrome.ContinueOnError = null;
             UseBrowserChrome.Timeout = null;
             UseBrowserChrome.InUiElement = null;

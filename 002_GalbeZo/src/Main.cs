@@ -516,14 +516,11 @@ namespace GalbeZo
             // The window is brought to the front and the field is clicked once before typing.
             // Together these make sure keystrokes land in this input.
             TypeIntoUsername.ActivateBefore = new System.Activities.InArgument<bool>() {Expression = new System.Activities.Expressions.Literal<bool>() {Value = true, Result = null, DisplayName = "Literal<Boolean>"}, EvaluationOrder = -1};
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickMode> Expression1 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickMode>() {Value = UiPath.UIAutomationNext.Enums.NClickMode.Single, Result = null, DisplayName = "Literal<NClickMode>"};
-            TypeIntoUsername.ClickBeforeMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickMode>() {Expression = Expression1, EvaluationOrder = -1};
+            TypeIntoUsername.ClickBeforeMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickMode>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickMode>() {Value = UiPath.UIAutomationNext.Enums.NClickMode.Single, Result = null, DisplayName = "Literal<NClickMode>"}, EvaluationOrder = -1};
             TypeIntoUsername.DisplayName = DisplayName5;
             // SingleLine clears the field before typing, so a value left from an earlier attempt
             // is replaced, not extended.
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NEmptyFieldMode> Expression2 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NEmptyFieldMode>() {Value = UiPath.UIAutomationNext.Enums.NEmptyFieldMode.SingleLine, Result = null, DisplayName = "Literal<NEmp" +
-                    "tyFieldMode>"};
-            TypeIntoUsername.EmptyFieldMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NEmptyFieldMode>() {Expression = Expression2, EvaluationOrder = -1};
+            TypeIntoUsername.EmptyFieldMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NEmptyFieldMode>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NEmptyFieldMode>() {Value = UiPath.UIAutomationNext.Enums.NEmptyFieldMode.SingleLine, Result = null, DisplayName = "Literal<NEmptyFieldMode>"}, EvaluationOrder = -1};
             // Simulate sends input through the element rather than real mouse and keyboard events.
             // The card itself connects through the debugger API, set further down.
             TypeIntoUsername.InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.Simulate;
@@ -553,12 +550,9 @@ namespace GalbeZo
 
             UiPath.UIAutomationNext.Activities.NTypeInto TypeIntoPassword = new UiPath.UIAutomationNext.Activities.NTypeInto();
             TypeIntoPassword.ActivateBefore = new System.Activities.InArgument<bool>() {Expression = new System.Activities.Expressions.Literal<bool>() {Value = true, Result = null, DisplayName = "Literal<Boolean>"}, EvaluationOrder = -1};
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickMode> Expression3 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickMode>() {Value = UiPath.UIAutomationNext.Enums.NClickMode.Single, Result = null, DisplayName = "Literal<NClickMode>"};
-            TypeIntoPassword.ClickBeforeMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickMode>() {Expression = Expression3, EvaluationOrder = -1};
+            TypeIntoPassword.ClickBeforeMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickMode>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickMode>() {Value = UiPath.UIAutomationNext.Enums.NClickMode.Single, Result = null, DisplayName = "Literal<NClickMode>"}, EvaluationOrder = -1};
             TypeIntoPassword.DisplayName = DisplayName8;
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NEmptyFieldMode> Expression4 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NEmptyFieldMode>() {Value = UiPath.UIAutomationNext.Enums.NEmptyFieldMode.SingleLine, Result = null, DisplayName = "Literal<NEmp" +
-                    "tyFieldMode>"};
-            TypeIntoPassword.EmptyFieldMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NEmptyFieldMode>() {Expression = Expression4, EvaluationOrder = -1};
+            TypeIntoPassword.EmptyFieldMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NEmptyFieldMode>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NEmptyFieldMode>() {Value = UiPath.UIAutomationNext.Enums.NEmptyFieldMode.SingleLine, Result = null, DisplayName = "Literal<NEmptyFieldMode>"}, EvaluationOrder = -1};
             TypeIntoPassword.InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.Simulate;
             TypeIntoPassword.ScopeIdentifier = ScopeIdentifier1;
             // Text is null because the password goes through SecureText with IsPassword true.
@@ -582,14 +576,11 @@ namespace GalbeZo
             Activities1.Add((UiPath.UIAutomationNext.Activities.NTypeInto)Init(TypeIntoPassword, "NTypeInto_2"));
 
             UiPath.UIAutomationNext.Activities.NClick ClickLogin = new UiPath.UIAutomationNext.Activities.NClick();
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickType> Expression5 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickType>() {Value = UiPath.UIAutomationNext.Enums.NClickType.Single, Result = null, DisplayName = "Literal<NClickType>"};
-            ClickLogin.ClickType = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickType>() {Expression = Expression5, EvaluationOrder = -1};
+            ClickLogin.ClickType = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickType>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickType>() {Value = UiPath.UIAutomationNext.Enums.NClickType.Single, Result = null, DisplayName = "Literal<NClickType>"}, EvaluationOrder = -1};
             ClickLogin.DisplayName = DisplayName11;
             ClickLogin.InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.Simulate;
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NKeyModifiers> Expression6 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Value = UiPath.UIAutomationNext.Enums.NKeyModifiers.None, Result = null, DisplayName = "Literal<NKeyModifiers>"};
-            ClickLogin.KeyModifiers = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Expression = Expression6, EvaluationOrder = -1};
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NMouseButton> Expression7 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NMouseButton>() {Value = UiPath.UIAutomationNext.Enums.NMouseButton.Left, Result = null, DisplayName = "Literal<NMouseButton>"};
-            ClickLogin.MouseButton = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NMouseButton>() {Expression = Expression7, EvaluationOrder = -1};
+            ClickLogin.KeyModifiers = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Value = UiPath.UIAutomationNext.Enums.NKeyModifiers.None, Result = null, DisplayName = "Literal<NKeyModifiers>"}, EvaluationOrder = -1};
+            ClickLogin.MouseButton = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NMouseButton>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NMouseButton>() {Value = UiPath.UIAutomationNext.Enums.NMouseButton.Left, Result = null, DisplayName = "Literal<NMouseButton>"}, EvaluationOrder = -1};
             ClickLogin.ScopeIdentifier = ScopeIdentifier1;
             ClickLogin.Version = UiPath.UIAutomationNext.Enums.NActivityVersion.V3;
             ClickLogin.Target = Target5;
@@ -606,14 +597,11 @@ namespace GalbeZo
             Activities1.Add((UiPath.UIAutomationNext.Activities.NClick)Init(ClickLogin, "NClick_1"));
 
             UiPath.UIAutomationNext.Activities.NClick ClickWorkItems = new UiPath.UIAutomationNext.Activities.NClick();
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickType> Expression8 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickType>() {Value = UiPath.UIAutomationNext.Enums.NClickType.Single, Result = null, DisplayName = "Literal<NClickType>"};
-            ClickWorkItems.ClickType = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickType>() {Expression = Expression8, EvaluationOrder = -1};
+            ClickWorkItems.ClickType = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickType>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickType>() {Value = UiPath.UIAutomationNext.Enums.NClickType.Single, Result = null, DisplayName = "Literal<NClickType>"}, EvaluationOrder = -1};
             ClickWorkItems.DisplayName = DisplayName14;
             ClickWorkItems.InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.Simulate;
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NKeyModifiers> Expression9 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Value = UiPath.UIAutomationNext.Enums.NKeyModifiers.None, Result = null, DisplayName = "Literal<NKeyModifiers>"};
-            ClickWorkItems.KeyModifiers = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Expression = Expression9, EvaluationOrder = -1};
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NMouseButton> Expression10 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NMouseButton>() {Value = UiPath.UIAutomationNext.Enums.NMouseButton.Left, Result = null, DisplayName = "Literal<NMouseButton>"};
-            ClickWorkItems.MouseButton = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NMouseButton>() {Expression = Expression10, EvaluationOrder = -1};
+            ClickWorkItems.KeyModifiers = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Value = UiPath.UIAutomationNext.Enums.NKeyModifiers.None, Result = null, DisplayName = "Literal<NKeyModifiers>"}, EvaluationOrder = -1};
+            ClickWorkItems.MouseButton = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NMouseButton>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NMouseButton>() {Value = UiPath.UIAutomationNext.Enums.NMouseButton.Left, Result = null, DisplayName = "Literal<NMouseButton>"}, EvaluationOrder = -1};
             ClickWorkItems.ScopeIdentifier = ScopeIdentifier1;
             ClickWorkItems.Version = UiPath.UIAutomationNext.Enums.NActivityVersion.V3;
             ClickWorkItems.Target = Target7;
@@ -661,14 +649,11 @@ namespace GalbeZo
             Activities1.Add((UiPath.UIAutomationNext.Activities.NExtractData)Init(ExtractDataWorkItems, "NExtractData_1"));
 
             UiPath.UIAutomationNext.Activities.NClick ClickLogOut = new UiPath.UIAutomationNext.Activities.NClick();
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickType> Expression11 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickType>() {Value = UiPath.UIAutomationNext.Enums.NClickType.Single, Result = null, DisplayName = "Literal<NClickType>"};
-            ClickLogOut.ClickType = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickType>() {Expression = Expression11, EvaluationOrder = -1};
+            ClickLogOut.ClickType = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NClickType>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NClickType>() {Value = UiPath.UIAutomationNext.Enums.NClickType.Single, Result = null, DisplayName = "Literal<NClickType>"}, EvaluationOrder = -1};
             ClickLogOut.DisplayName = DisplayName20;
             ClickLogOut.InteractionMode = UiPath.UIAutomationNext.Enums.NChildInteractionMode.Simulate;
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NKeyModifiers> Expression12 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Value = UiPath.UIAutomationNext.Enums.NKeyModifiers.None, Result = null, DisplayName = "Literal<NKeyModifiers>"};
-            ClickLogOut.KeyModifiers = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Expression = Expression12, EvaluationOrder = -1};
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NMouseButton> Expression13 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NMouseButton>() {Value = UiPath.UIAutomationNext.Enums.NMouseButton.Left, Result = null, DisplayName = "Literal<NMouseButton>"};
-            ClickLogOut.MouseButton = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NMouseButton>() {Expression = Expression13, EvaluationOrder = -1};
+            ClickLogOut.KeyModifiers = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NKeyModifiers>() {Value = UiPath.UIAutomationNext.Enums.NKeyModifiers.None, Result = null, DisplayName = "Literal<NKeyModifiers>"}, EvaluationOrder = -1};
+            ClickLogOut.MouseButton = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NMouseButton>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NMouseButton>() {Value = UiPath.UIAutomationNext.Enums.NMouseButton.Left, Result = null, DisplayName = "Literal<NMouseButton>"}, EvaluationOrder = -1};
             ClickLogOut.ScopeIdentifier = ScopeIdentifier1;
             ClickLogOut.Version = UiPath.UIAutomationNext.Enums.NActivityVersion.V3;
             ClickLogOut.Target = Target10;
@@ -686,8 +671,7 @@ namespace GalbeZo
 
             UiPath.Core.Activities.LogMessage LogMessage1 = new UiPath.Core.Activities.LogMessage();
             LogMessage1.DisplayName = DisplayName21;
-            System.Activities.Expressions.Literal<UiPath.Core.Activities.LogLevel> Expression14 = new System.Activities.Expressions.Literal<UiPath.Core.Activities.LogLevel>() {Value = UiPath.Core.Activities.LogLevel.Info, Result = null, DisplayName = "Literal<LogLevel>"};
-            LogMessage1.Level = new System.Activities.InArgument<UiPath.Core.Activities.LogLevel>() {Expression = Expression14, EvaluationOrder = -1};
+            LogMessage1.Level = new System.Activities.InArgument<UiPath.Core.Activities.LogLevel>() {Expression = new System.Activities.Expressions.Literal<UiPath.Core.Activities.LogLevel>() {Value = UiPath.Core.Activities.LogLevel.Info, Result = null, DisplayName = "Literal<LogLevel>"}, EvaluationOrder = -1};
             LogMessage1.Message = new System.Activities.InArgument<object>() {Expression = new Microsoft.VisualBasic.Activities.VisualBasicValue<object>(Text1)};
             Activities1.Add((UiPath.Core.Activities.LogMessage)Init(LogMessage1, "LogMessage_1"));
             // Variables are attached to the inner sequence after its activities are built. They
@@ -719,8 +703,7 @@ namespace GalbeZo
             UseBrowserChrome.AttachMode = UiPath.UIAutomationNext.Enums.NAppAttachMode.SingleWindow;
             // The browser is closed at the end only if this card opened it. A browser that was
             // already open stays open.
-            System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NAppCloseMode> Expression15 = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NAppCloseMode>() {Value = UiPath.UIAutomationNext.Enums.NAppCloseMode.IfOpenedByAppBrowser, Result = null, DisplayName = DisplayName1};
-            UseBrowserChrome.CloseMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NAppCloseMode>() {Expression = Expression15, EvaluationOrder = -1};
+            UseBrowserChrome.CloseMode = new System.Activities.InArgument<UiPath.UIAutomationNext.Enums.NAppCloseMode>() {Expression = new System.Activities.Expressions.Literal<UiPath.UIAutomationNext.Enums.NAppCloseMode>() {Value = UiPath.UIAutomationNext.Enums.NAppCloseMode.IfOpenedByAppBrowser, Result = null, DisplayName = DisplayName1}, EvaluationOrder = -1};
             UseBrowserChrome.DisplayName = DisplayName2;
             UseBrowserChrome.InteractionMode = UiPath.UIAutomationNext.Enums.NInteractionMode.DebuggerApi;
             UseBrowserChrome.ScopeGuid = ScopeIdentifier1;
